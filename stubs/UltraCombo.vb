@@ -16,6 +16,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property LimitToList As Boolean
         Public ReadOnly Property DisplayLayout As New ComboLayout
 
+        Public Sub New()
+            Follow(Me)
+        End Sub
+
         Public Shadows Property DataSource As Object
             Get
                 Return _dataSource

@@ -7,6 +7,10 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Event ValueChanged As EventHandler
 
+        Public Sub New()
+            Follow(Me)
+        End Sub
+
         Public Property Value As Object
             Get
                 Return Text

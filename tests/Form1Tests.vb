@@ -47,4 +47,88 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub StartShowsNoRowAndTheClassEmpty()
+        Using form = Open()
+            For Each name In {"UltraCombo1", "UltraCombo2", "UltraCombo3"}
+                Assert.Equal("", Combo(form, name).Text)
+                Assert.Null(Combo(form, name).Value)
+            Next
+            Assert.Equal("Nothing", Answer(form, "UltraButton1"))
+            Assert.Equal("HasValue = False", Answer(form, "UltraButton2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComboBoundByValueWritesTheRowAtOnceAndNothingWhenEmptied()
+        Using form = Open()
+            Dim combo1 = Combo(form, "UltraCombo1")
+            combo1.Focus()
+            combo1.SelectedIndex = 1
+            Assert.Equal("B", Answer(form, "UltraButton1"))
+            Assert.Equal("B", form.Controls("UltraTextEditor1").Text)
+            combo1.Text = ""
+            Assert.Equal("Nothing", Answer(form, "UltraButton1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComboBoundByTextWritesOnLeavingAndAnEmptyStringWhenEmptied()
+        Using form = Open()
+            Dim combo2 = Combo(form, "UltraCombo2")
+            combo2.Focus()
+            combo2.SelectedIndex = 2
+            Assert.Equal("Nothing", Answer(form, "UltraButton1"))
+            MoveOn(form)
+            Assert.Equal("C", Answer(form, "UltraButton1"))
+            combo2.Focus()
+            combo2.Text = ""
+            MoveOn(form)
+            Assert.Equal("Empty string", Answer(form, "UltraButton1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextEditorWritesWhatIsTypedOnLeaving()
+        Using form = Open()
+            Combo(form, "UltraCombo1").SelectedIndex = 1
+            Dim editor1 = form.Controls("UltraTextEditor1")
+            editor1.Focus()
+            editor1.Text = "typed"
+            MoveOn(form)
+            Assert.Equal("typed", Answer(form, "UltraButton1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComboBoundToNullableIntWritesTheRowAndNothingWhenEmptied()
+        Using form = Open()
+            Dim combo3 = Combo(form, "UltraCombo3")
+            combo3.Focus()
+            combo3.SelectedIndex = 1
+            Assert.Equal("2", Answer(form, "UltraButton2"))
+            combo3.Text = ""
+            Assert.Equal("HasValue = False", Answer(form, "UltraButton2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextThatNamesNoRowIsUndoneOnLeaving()
+        Using form = Open()
+            Dim combo1 = Combo(form, "UltraCombo1")
+            Dim combo2 = Combo(form, "UltraCombo2")
+            combo1.Focus()
+            combo1.SelectedIndex = 0
+            combo1.Text = "Z"
+            combo2.Focus()
+            Assert.Equal("A", combo1.Text)
+            Assert.Equal("A", Answer(form, "UltraButton1"))
+            combo2.SelectedIndex = 2
+            combo2.Text = "Z"
+            MoveOn(form)
+            Assert.Equal("C", combo2.Text)
+            Assert.Equal("C", Answer(form, "UltraButton1"))
+        End Using
+    End Sub
+
 End Class
