@@ -91,6 +91,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub TextEditorWritesWhatIsTypedOnLeaving()
         Using form = Open()
+            ' With a row picked in the Value-bound combo, which the typed text comes back to and must not undo.
             Combo(form, "UltraCombo1").SelectedIndex = 1
             Dim editor1 = form.Controls("UltraTextEditor1")
             editor1.Focus()
